@@ -1,0 +1,62 @@
+Public Class Parameter
+    Private _Name As String
+    Public ReadOnly Property Name As String
+        Get
+            Return _Name
+        End Get
+    End Property
+    Private _OldTextValue As String
+    Public ReadOnly Property OldTextValue As String
+        Get
+            Return _OldTextValue
+        End Get
+    End Property
+    Sub New(Name As String, OldTextValue As String)
+        _Name = Name
+        _OldTextValue = OldTextValue
+        ' The dot becomes a comma because Parse uses the current culture, which must read a comma
+        ' as decimal separator; non-numeric text throws.
+        Dim TDec = Decimal.Parse(OldTextValue.Replace(".", ","))
+        ' Start equals end, so GetValueAt returns the read value until one changes.
+        _StartValue = TDec
+        _EndValue = TDec
+    End Sub
+    Private _StartValue As Decimal
+    Property StartValue As Decimal
+        Get
+            Return _StartValue
+        End Get
+        Set(value As Decimal)
+            _StartValue = value
+        End Set
+    End Property
+    ReadOnly Property StartValueText As String
+        Get
+            Return _StartValue.ToString.Replace(",", ".")
+        End Get
+    End Property
+    Private _EndValue As Decimal
+    Property EndValue As Decimal
+        Get
+            Return _EndValue
+        End Get
+        Set(value As Decimal)
+            _EndValue = value
+        End Set
+    End Property
+    ReadOnly Property EndValueText As String
+        Get
+            Return _EndValue.ToString.Replace(",", ".")
+        End Get
+    End Property
+    Public ReadOnly Property Text As String
+        Get
+            Return "{" & _Name & "}"
+        End Get
+    End Property
+    Function GetValueAt(Percentage As Decimal) As String
+        ' Percentage is a fraction, not 0 to 100: start 2, end 4 and 0.25 give "2.5". Values
+        ' outside 0 to 1 extrapolate.
+        Return ((EndValue - StartValue) * Percentage + StartValue).ToString.Replace(",", ".")
+    End Function
+End Class
