@@ -58,11 +58,11 @@ Module Functions
 
     Sub SaveFile(Content As String)
         ' Waits, polling every 5 ms, until no other save is running.
-        While Thread.VolatileRead(Saving)
+        While Volatile.Read(Saving)
             Thread.Sleep(5)
         End While
 
-        Thread.VolatileWrite(Saving, True)
+        Volatile.Write(Saving, True)
         Dim environment As String = "Moods"
         Dim realenvironment As String = Main.Environment
         If (Main.Environment.StartsWith("Storm")) Then
@@ -77,7 +77,7 @@ Module Functions
 
         ' Cleared even when the write failed, since IOException is swallowed, so later saves are
         ' not blocked.
-        Thread.VolatileWrite(Saving, False)
+        Volatile.Write(Saving, False)
     End Sub
 
     Sub RefreshFileInRender()

@@ -55,7 +55,7 @@ Public Class Parameter
         End Get
     End Property
     Function GetValueAt(Percentage As Decimal) As String
-        ' Percentage is a fraction, not 0 to 100: start 2, end 4 and 0.25 give "2.5". Values
+        ' Percentage is a fraction, not 0 to 100: start 2, end 4 and 0.25 give "2.50". Values
         ' outside 0 to 1 extrapolate.
         Return ((EndValue - StartValue) * Percentage + StartValue).ToString.Replace(",", ".")
     End Function
