@@ -73,11 +73,11 @@ Module Functions
         Try
             File.WriteAllText(My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork\" + environment + "\" + Main.Mood + "\Mood.MoodSetting.xml", Content)
         Catch ioe As IOException
+        Finally
+            ' Cleared even when the write failed, whether IOException is swallowed or another
+            ' error is thrown, so later saves are not blocked.
+            Volatile.Write(Saving, False)
         End Try
-
-        ' Cleared even when the write failed, since IOException is swallowed, so later saves are
-        ' not blocked.
-        Volatile.Write(Saving, False)
     End Sub
 
     Sub RefreshFileInRender()
@@ -93,7 +93,7 @@ Module Functions
             newFileContent = newFileContent.Replace(param.Text, param.GetValueAt(temp))
         Next
 
-        Main.TrackBar1.Value = Convert.ToInt32(temp)
+        Main.TrackBar1.Value = Convert.ToInt32(temp * Main.TrackBar1.Maximum)
 
         SaveFile(newFileContent)
     End Sub

@@ -306,10 +306,11 @@ Partial Class Main
         Me.TrackBar1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TrackBar1.Enabled = False
         Me.TrackBar1.Location = New System.Drawing.Point(565, 333)
-        Me.TrackBar1.Maximum = 1
+        Me.TrackBar1.Maximum = 100
         Me.TrackBar1.Name = "TrackBar1"
         Me.TrackBar1.Size = New System.Drawing.Size(207, 45)
         Me.TrackBar1.TabIndex = 18
+        Me.TrackBar1.TickFrequency = 10
         '
         'RenderTimer
         '

@@ -59,7 +59,7 @@ Public Class Main
     Private Sub ValueTextBox_TextChanged(sender As Object, e As EventArgs) Handles StartValueTextBox.TextChanged, EndValueTextBox.TextChanged
         Dim param As Parameter = ParametersComboBox.SelectedItem
         Dim value As Decimal
-        If param Is Nothing OrElse Not Decimal.TryParse(sender.Text.Replace(".", ","), value) Then
+        If param Is Nothing OrElse Not Decimal.TryParse(sender.Text.Replace(".", ","), Globalization.NumberStyles.Number, Globalization.CultureInfo.GetCultureInfo("fr-FR"), value) Then
             Return
         End If
         If sender Is StartValueTextBox Then

@@ -14,9 +14,9 @@ Public Class Parameter
     Sub New(Name As String, OldTextValue As String)
         _Name = Name
         _OldTextValue = OldTextValue
-        ' The dot becomes a comma because Parse uses the current culture, which must read a comma
-        ' as decimal separator; non-numeric text throws.
-        Dim TDec = Decimal.Parse(OldTextValue.Replace(".", ","))
+        ' The dot becomes a comma, which the French culture reads as decimal separator whatever
+        ' the machine's culture; non-numeric text throws.
+        Dim TDec = Decimal.Parse(OldTextValue.Replace(".", ","), Globalization.CultureInfo.GetCultureInfo("fr-FR"))
         ' Start equals end, so GetValueAt returns the read value until one changes.
         _StartValue = TDec
         _EndValue = TDec
