@@ -9,21 +9,21 @@ Module Functions
     ''' into the editor.
     ''' </summary>
     Function LoadFile() As Boolean
-        Dim environment As String = "Moods"
-        Dim realenvironment As String = Main.Environment
+        Dim moodsFolder As String = "Moods"
+        Dim skinFolder As String = Main.Environment
         ' An environment starting with Storm maps to the Storm skin folder plus a Moods folder
         ' with the rest of the name, e.g. Storm2 gives Skins\Storm\ModWork\Moods2.
         If (Main.Environment.StartsWith("Storm")) Then
-            environment += Main.Environment.Substring(5)
-            realenvironment = "Storm"
+            moodsFolder += Main.Environment.Substring(5)
+            skinFolder = "Storm"
         End If
 
-        CreateDirectoryIfNotExists(My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork")
-        CreateDirectoryIfNotExists(My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork\" + environment)
-        CreateDirectoryIfNotExists(My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork\" + environment + "\" + Main.Mood)
+        CreateDirectoryIfNotExists(My.Settings.MPResourcesFolderAddress + "\Skins\" + skinFolder + "\ModWork")
+        CreateDirectoryIfNotExists(My.Settings.MPResourcesFolderAddress + "\Skins\" + skinFolder + "\ModWork\" + moodsFolder)
+        CreateDirectoryIfNotExists(My.Settings.MPResourcesFolderAddress + "\Skins\" + skinFolder + "\ModWork\" + moodsFolder + "\" + Main.Mood)
         CreateMoodFileIfNotExists(Main.Environment, Main.Mood)
 
-        Main.XMLMoodTextBox.Text = File.ReadAllText(My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork\" + environment + "\" + Main.Mood + "\Mood.MoodSetting.xml")
+        Main.XMLMoodTextBox.Text = File.ReadAllText(My.Settings.MPResourcesFolderAddress + "\Skins\" + skinFolder + "\ModWork\" + moodsFolder + "\" + Main.Mood + "\Mood.MoodSetting.xml")
         ' Records the text as loaded, before any edit.
         Main.OldFileContent = Main.XMLMoodTextBox.Text
 
@@ -39,14 +39,14 @@ Module Functions
     End Sub
 
     Sub CreateMoodFileIfNotExists(Environment As String, Mood As String)
-        Dim environment_ As String = "Moods"
-        Dim realenvironment As String = Environment
+        Dim moodsFolder As String = "Moods"
+        Dim skinFolder As String = Environment
         If (Main.Environment.StartsWith("Storm")) Then
-            environment_ += Environment.Substring(5)
-            realenvironment = "Storm"
+            moodsFolder += Environment.Substring(5)
+            skinFolder = "Storm"
         End If
 
-        Dim path As String = My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork\" + environment_ + "\" + Mood + "\Mood.MoodSetting.xml"
+        Dim path As String = My.Settings.MPResourcesFolderAddress + "\Skins\" + skinFolder + "\ModWork\" + moodsFolder + "\" + Mood + "\Mood.MoodSetting.xml"
 
         ' An existing file is never overwritten; only a missing one gets the built-in template.
         If Not (File.Exists(path)) Then
@@ -63,15 +63,15 @@ Module Functions
         End While
 
         Volatile.Write(Saving, True)
-        Dim environment As String = "Moods"
-        Dim realenvironment As String = Main.Environment
+        Dim moodsFolder As String = "Moods"
+        Dim skinFolder As String = Main.Environment
         If (Main.Environment.StartsWith("Storm")) Then
-            environment += Main.Environment.Substring(5)
-            realenvironment = "Storm"
+            moodsFolder += Main.Environment.Substring(5)
+            skinFolder = "Storm"
         End If
 
         Try
-            File.WriteAllText(My.Settings.MPResourcesFolderAddress + "\Skins\" + realenvironment + "\ModWork\" + environment + "\" + Main.Mood + "\Mood.MoodSetting.xml", Content)
+            File.WriteAllText(My.Settings.MPResourcesFolderAddress + "\Skins\" + skinFolder + "\ModWork\" + moodsFolder + "\" + Main.Mood + "\Mood.MoodSetting.xml", Content)
         Catch ioe As IOException
         Finally
             ' Cleared even when the write failed, whether IOException is swallowed or another
