@@ -83,17 +83,17 @@ Module Functions
     Sub RefreshFileInRender()
         Dim newFileContent As String = Main.XMLMoodTextBox.Text
         ' Progress after this frame: frame 0 of 10 gives 0.1, and the last frame gives 1.
-        Dim temp As Decimal = CDec((Main.RenderCurrentFrame + 1) / Main.RenderFramesCount)
-        RenderingForm.UpdateProgress(temp)
+        Dim progress As Decimal = CDec((Main.RenderCurrentFrame + 1) / Main.RenderFramesCount)
+        RenderingForm.UpdateProgress(progress)
         RenderingForm.UpdateFrameLabel(Main.RenderCurrentFrame.ToString + "/" + Main.RenderFramesCount.ToString)
 
         ' Each parameter's text is replaced everywhere with its value at this progress; the editor
         ' text itself stays unchanged.
         For Each param As Parameter In Main.ParametersComboBox.Items
-            newFileContent = newFileContent.Replace(param.Text, param.GetValueAt(temp))
+            newFileContent = newFileContent.Replace(param.Text, param.GetValueAt(progress))
         Next
 
-        Main.TrackBar1.Value = Convert.ToInt32(temp * Main.TrackBar1.Maximum)
+        Main.TrackBar1.Value = Convert.ToInt32(progress * Main.TrackBar1.Maximum)
 
         SaveFile(newFileContent)
     End Sub
