@@ -54,9 +54,9 @@ Public Class Parameter
             Return "{" & _Name & "}"
         End Get
     End Property
-    Function GetValueAt(Percentage As Decimal) As String
-        ' Percentage is a fraction, not 0 to 100: start 2, end 4 and 0.25 give "2.50". Values
+    Function GetValueAt(Progress As Decimal) As String
+        ' Progress is a fraction, not 0 to 100: start 2, end 4 and 0.25 give "2.50". Values
         ' outside 0 to 1 extrapolate.
-        Return ((EndValue - StartValue) * Percentage + StartValue).ToString.Replace(",", ".")
+        Return ((EndValue - StartValue) * Progress + StartValue).ToString.Replace(",", ".")
     End Function
 End Class
