@@ -16,10 +16,10 @@ Public Class Parameter
         _OldTextValue = OldTextValue
         ' The dot becomes a comma, which the French culture reads as decimal separator whatever
         ' the machine's culture; non-numeric text throws.
-        Dim TDec = Decimal.Parse(OldTextValue.Replace(".", ","), Globalization.CultureInfo.GetCultureInfo("fr-FR"))
+        Dim ReadValue = Decimal.Parse(OldTextValue.Replace(".", ","), Globalization.CultureInfo.GetCultureInfo("fr-FR"))
         ' Start equals end, so GetValueAt returns the read value until one changes.
-        _StartValue = TDec
-        _EndValue = TDec
+        _StartValue = ReadValue
+        _EndValue = ReadValue
     End Sub
     Private _StartValue As Decimal
     Property StartValue As Decimal
