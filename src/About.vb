@@ -1,6 +1,6 @@
 Public NotInheritable Class About
 
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Needs an owner form, which stays disabled while the box is open.
         Me.Owner.Enabled = False
         ' Set the title of the form.
